@@ -112,6 +112,7 @@ Public Class Installing
 
     Public Sub InjectToD()
         Try
+            InstallWhat.Backup()
             Dim x As Integer = 0
             Do
                 'Injecting TOD
