@@ -6,13 +6,14 @@ Public Class WizardTests
         CloseAll()
     End Sub
 
+    Private Const Inside As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+
     Private Shared Sub Hover(ByVal c As Control)
-        GetType(Control).GetMethod("OnMouseEnter", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        GetType(Control).GetMethod("OnMouseEnter", Inside).Invoke(c, {EventArgs.Empty})
     End Sub
 
     <Fact>
     Sub ProgramStartsOnTheDirectXPageAndEndsWithItsLastPage()
-        Const Inside As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
         Dim app As New Global.Triple.My.MyApplication
         Dim base As Type = GetType(ApplicationServices.WindowsFormsApplicationBase)
         base.GetMethod("OnCreateMainForm", Inside).Invoke(app, Nothing)
