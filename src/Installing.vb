@@ -66,6 +66,8 @@ Public Class Installing
         If InstallWhat.Selection(2) = "Yes" Then
             lblComplete.Text = "Injecting the Time of Day files..."
             InjectToD()
+            ' InjectToD closes the page when it fails, so the install stops there.
+            If IsDisposed Then Exit Sub
         Else
             ProgressBar1.Value += 45
         End If
@@ -129,11 +131,12 @@ Public Class Installing
 
                 ' CommitUpdate rewrites level.pak in place. A missing pak throws here and ends the
                 ' loop.
-                Dim zip1 As New ICSharpCode.SharpZipLib.Zip.ZipFile(InstallWhat.strDirectory & "\game\levels\" & InstallWhat.strToDs(x) & "\level.pak")
-                zip1.BeginUpdate()
-                zip1.Add("mission_mission0.xml")
-                zip1.CommitUpdate()
-                zip1.Close()
+                Using zip1 As New ICSharpCode.SharpZipLib.Zip.ZipFile(InstallWhat.strDirectory & "\game\levels\" & InstallWhat.strToDs(x) & "\level.pak")
+                    zip1.BeginUpdate()
+                    zip1.Add("mission_mission0.xml")
+                    zip1.CommitUpdate()
+                    zip1.Close()
+                End Using
 
                 Dim wr As New FileInfo(MyLocation.strMyLocation & "mission_mission0.xml")
                 ' Removing the file and the now-empty level folder lets the next level extract and

@@ -128,6 +128,7 @@ Public Class InstallTests
             Assert.Equal({"Warning", "Error: IOException"}, box.Captions)
         End Using
         Assert.Equal(Payload("DX9Advanced1autoexec.cfg"), File.ReadAllText(Path.Combine(game, "autoexec.cfg")))
+        Assert.False(File.Exists(Path.Combine(game, "README.txt")), "the install went on after the error")
     End Sub
 
 End Class
