@@ -5,10 +5,9 @@ Public Class LoC
 #Region "Button cancel/next/previous"
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         ' Only a Yes answer closes the form; No leaves the wizard where it is.
-        Dim result2 As DialogResult = MessageBox.Show("Are you sure you want to stop the installation?", "Exit?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         'Ask the question.
         'Closes the form on YES.
-        If result2 = DialogResult.Yes Then
+        If MessageBox.Show("Are you sure you want to stop the installation?", "Exit?", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             Me.Close()
         Else
             Exit Sub
@@ -48,10 +47,9 @@ Public Class LoC
         btnNext.Enabled = True
     End Sub
     ''' <summary>
-    ''' Despite the name, this handles MouseEnter; the specs stay shown until the pointer reaches
-    ''' the form surface again.
+    ''' The specs stay shown until the pointer reaches the form surface again.
     ''' </summary>
-    Private Sub Low_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Low.MouseEnter, LowToMedium.MouseEnter, Medium.MouseEnter, MediumToHigh.MouseEnter, High.MouseEnter
+    Private Sub Low_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Low.MouseEnter, LowToMedium.MouseEnter, Medium.MouseEnter, MediumToHigh.MouseEnter, High.MouseEnter
         'Shows related info on certain buttons. When enter.
         If sender Is Low Then
             'Display specifics for low config.
