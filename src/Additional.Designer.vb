@@ -28,21 +28,21 @@ Partial Class Additional
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.btnCancel = New System.Windows.Forms.Button
         Me.InstallToD = New System.Windows.Forms.CheckBox
-        Me.WinXP = New System.Windows.Forms.GroupBox
+        Me.ToD = New System.Windows.Forms.GroupBox
         Me.Panel1 = New System.Windows.Forms.Panel
         Me.Label1 = New System.Windows.Forms.Label
         Me.Label2 = New System.Windows.Forms.Label
         Me.installSystem = New System.Windows.Forms.RadioButton
-        Me.WindowsVista = New System.Windows.Forms.GroupBox
+        Me.ConfigFile = New System.Windows.Forms.GroupBox
         Me.pnlButtons = New System.Windows.Forms.Panel
         Me.Label3 = New System.Windows.Forms.Label
         Me.picbox1 = New System.Windows.Forms.PictureBox
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.lblInfo = New System.Windows.Forms.Label
         Me.GroupBox1.SuspendLayout()
-        Me.WinXP.SuspendLayout()
+        Me.ToD.SuspendLayout()
         Me.Panel1.SuspendLayout()
-        Me.WindowsVista.SuspendLayout()
+        Me.ConfigFile.SuspendLayout()
         Me.pnlButtons.SuspendLayout()
         CType(Me.picbox1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox2.SuspendLayout()
@@ -130,15 +130,15 @@ Partial Class Additional
         Me.InstallToD.Text = "Install SkyForge's TOD"
         Me.InstallToD.UseVisualStyleBackColor = True
         '
-        'WinXP
+        'ToD
         '
-        Me.WinXP.Controls.Add(Me.InstallToD)
-        Me.WinXP.Location = New System.Drawing.Point(184, 110)
-        Me.WinXP.Name = "WinXP"
-        Me.WinXP.Size = New System.Drawing.Size(165, 44)
-        Me.WinXP.TabIndex = 25
-        Me.WinXP.TabStop = False
-        Me.WinXP.Text = "SkyForge's TOD"
+        Me.ToD.Controls.Add(Me.InstallToD)
+        Me.ToD.Location = New System.Drawing.Point(184, 110)
+        Me.ToD.Name = "ToD"
+        Me.ToD.Size = New System.Drawing.Size(165, 44)
+        Me.ToD.TabIndex = 25
+        Me.ToD.TabStop = False
+        Me.ToD.Text = "SkyForge's TOD"
         '
         'Panel1
         '
@@ -181,16 +181,16 @@ Partial Class Additional
         Me.installSystem.Text = "Install System.cfg"
         Me.installSystem.UseVisualStyleBackColor = True
         '
-        'WindowsVista
+        'ConfigFile
         '
-        Me.WindowsVista.Controls.Add(Me.installSystem)
-        Me.WindowsVista.Controls.Add(Me.InstallAutoexec)
-        Me.WindowsVista.Location = New System.Drawing.Point(184, 231)
-        Me.WindowsVista.Name = "WindowsVista"
-        Me.WindowsVista.Size = New System.Drawing.Size(165, 65)
-        Me.WindowsVista.TabIndex = 26
-        Me.WindowsVista.TabStop = False
-        Me.WindowsVista.Text = "Install Autoexec or System"
+        Me.ConfigFile.Controls.Add(Me.installSystem)
+        Me.ConfigFile.Controls.Add(Me.InstallAutoexec)
+        Me.ConfigFile.Location = New System.Drawing.Point(184, 231)
+        Me.ConfigFile.Name = "ConfigFile"
+        Me.ConfigFile.Size = New System.Drawing.Size(165, 65)
+        Me.ConfigFile.TabIndex = 26
+        Me.ConfigFile.TabStop = False
+        Me.ConfigFile.Text = "Install Autoexec or System"
         '
         'pnlButtons
         '
@@ -253,9 +253,9 @@ Partial Class Additional
         Me.ClientSize = New System.Drawing.Size(607, 394)
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.GroupBox1)
-        Me.Controls.Add(Me.WinXP)
+        Me.Controls.Add(Me.ToD)
         Me.Controls.Add(Me.Panel1)
-        Me.Controls.Add(Me.WindowsVista)
+        Me.Controls.Add(Me.ConfigFile)
         Me.Controls.Add(Me.pnlButtons)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.picbox1)
@@ -267,12 +267,12 @@ Partial Class Additional
         Me.Text = "Triple C Installer"
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
-        Me.WinXP.ResumeLayout(False)
-        Me.WinXP.PerformLayout()
+        Me.ToD.ResumeLayout(False)
+        Me.ToD.PerformLayout()
         Me.Panel1.ResumeLayout(False)
         Me.Panel1.PerformLayout()
-        Me.WindowsVista.ResumeLayout(False)
-        Me.WindowsVista.PerformLayout()
+        Me.ConfigFile.ResumeLayout(False)
+        Me.ConfigFile.PerformLayout()
         Me.pnlButtons.ResumeLayout(False)
         CType(Me.picbox1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox2.ResumeLayout(False)
@@ -289,12 +289,12 @@ Partial Class Additional
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents btnCancel As System.Windows.Forms.Button
     Friend WithEvents InstallToD As System.Windows.Forms.CheckBox
-    Friend WithEvents WinXP As System.Windows.Forms.GroupBox
+    Friend WithEvents ToD As System.Windows.Forms.GroupBox
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents installSystem As System.Windows.Forms.RadioButton
-    Friend WithEvents WindowsVista As System.Windows.Forms.GroupBox
+    Friend WithEvents ConfigFile As System.Windows.Forms.GroupBox
     Friend WithEvents pnlButtons As System.Windows.Forms.Panel
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents picbox1 As System.Windows.Forms.PictureBox

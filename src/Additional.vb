@@ -70,7 +70,7 @@ Public Class Additional
         End If
     End Sub
 
-    Private Sub WinXP_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles WinXP.MouseEnter
+    Private Sub ToD_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToD.MouseEnter
         lblInfo.Text = "If you select this you the installer" & Chr(13) & Chr(10) & "will install SkyForge's Time of Day modification." _
         & Chr(13) & Chr(10) & "Which makes Crysis's environment look more" & Chr(13) & Chr(10) & "realistic than ever before."
     End Sub
@@ -79,12 +79,12 @@ Public Class Additional
 
     End Sub
 
-    Private Sub GroupBox1_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroupBox1.MouseEnter
+    Private Sub GroupBox1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroupBox1.MouseEnter
         lblInfo.Text = "Beginner user configs contains information on" & Chr(13) & Chr(10) & "almost every cvar used in Triple C V1.3." _
         & Chr(13) & Chr(10) & "While Advanced user configs do not."
     End Sub
 
-    Private Sub WindowsVista_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles WindowsVista.MouseEnter
+    Private Sub ConfigFile_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ConfigFile.MouseEnter
         lblInfo.Text = "If you choose system.cfg; custom sound" & Chr(13) & Chr(10) & "settings will not be applied"
     End Sub
 

@@ -98,7 +98,7 @@ Public Class WizardTests
         Assert.Equal("Advanced", InstallWhat.Selection(3))
         Assert.Equal("System.cfg", InstallWhat.Selection(4))
         Assert.True(extra.btnNext.Enabled)
-        Hover(extra.WindowsVista)
+        Hover(extra.ConfigFile)
         Assert.Contains("system.cfg", extra.lblInfo.Text)
 
         extra.btnNext.PerformClick()
