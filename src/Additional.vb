@@ -17,14 +17,14 @@ Public Class Additional
     ''' This handler also runs for the button being cleared, so switching choices adds to intCheck
     ''' again.
     ''' </summary>
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Advanced.CheckedChanged, Beginner.CheckedChanged
+    Private Sub Advanced_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Advanced.CheckedChanged, Beginner.CheckedChanged
         If sender Is Advanced Then
             InstallWhat.Selection(3) = "Advanced"
         ElseIf sender Is Beginner Then
             InstallWhat.Selection(3) = "Beginner"
         End If
         intCheck += 1
-        Button()
+        EnableNext()
     End Sub
 
     Private Sub InstallAutoexec_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InstallAutoexec.CheckedChanged, installSystem.CheckedChanged
@@ -34,15 +34,15 @@ Public Class Additional
             InstallWhat.Selection(4) = "System.cfg"
         End If
         intCheck += 1
-        Button()
+        EnableNext()
     End Sub
 
     Private Sub Additional_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Counts as one of the three steps Button() waits for.
+        ' Counts as one of the three steps EnableNext() waits for.
         intCheck += 1
     End Sub
 
-    Sub Button()
+    Sub EnableNext()
         ' Next is never disabled again here. Once each group has a checked button, a radio group
         ' cannot return to having none checked.
         If intCheck >= 3 AndAlso (Advanced.Checked Or Beginner.Checked) AndAlso (InstallAutoexec.Checked Or installSystem.Checked) Then
