@@ -71,8 +71,8 @@ Public Class Additional
     End Sub
 
     Private Sub ToD_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToD.MouseEnter
-        lblInfo.Text = "If you select this you the installer" & Chr(13) & Chr(10) & "will install SkyForge's Time of Day modification." _
-        & Chr(13) & Chr(10) & "Which makes Crysis's environment look more" & Chr(13) & Chr(10) & "realistic than ever before."
+        lblInfo.Text = "If you select this you the installer" & vbCrLf & "will install SkyForge's Time of Day modification." _
+        & vbCrLf & "Which makes Crysis's environment look more" & vbCrLf & "realistic than ever before."
     End Sub
 
     Private Sub InstallAutoexec_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles InstallAutoexec.MouseEnter
@@ -80,15 +80,15 @@ Public Class Additional
     End Sub
 
     Private Sub GroupBox1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroupBox1.MouseEnter
-        lblInfo.Text = "Beginner user configs contains information on" & Chr(13) & Chr(10) & "almost every cvar used in Triple C V1.3." _
-        & Chr(13) & Chr(10) & "While Advanced user configs do not."
+        lblInfo.Text = "Beginner user configs contains information on" & vbCrLf & "almost every cvar used in Triple C V1.3." _
+        & vbCrLf & "While Advanced user configs do not."
     End Sub
 
     Private Sub ConfigFile_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ConfigFile.MouseEnter
-        lblInfo.Text = "If you choose system.cfg; custom sound" & Chr(13) & Chr(10) & "settings will not be applied"
+        lblInfo.Text = "If you choose system.cfg; custom sound" & vbCrLf & "settings will not be applied"
     End Sub
 
     Private Sub Additional_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseEnter
-        lblInfo.Text = "Hover over a button to view more" & Chr(13) & Chr(10) & "information"
+        lblInfo.Text = "Hover over a button to view more" & vbCrLf & "information"
     End Sub
 End Class
