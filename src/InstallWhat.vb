@@ -26,18 +26,16 @@ Module InstallWhat
 
     Public Sub Backup()
 
-        Dim sr As String
-        Dim myLevels As DirectoryInfo
+        Dim strBackup As String
 
         'Backup
-        sr = "Crysis-Level-Folder-Backup.zip"
-        myLevels = New DirectoryInfo(strDirectory & "\game\levels") 'Gets the selected directory and puts a path to it.
-        Dim fi As New FileInfo(MyLocation.strMyLocation & sr) 'Puts a path to the location of the backup
+        strBackup = "Crysis-Level-Folder-Backup.zip"
+        Dim fi As New FileInfo(MyLocation.strMyLocation & strBackup) 'Puts a path to the location of the backup
         Dim fzBackup As New FastZip
         ' The zip is written to the working directory, but fi points into
         ' MyLocation.strMyLocation, so the move below only finds it when both are the same folder.
-        fzBackup.CreateZip(sr, strDirectory & "\game\levels\", True, "") 'Creates the backup
-        fi.MoveTo(strDirectory & "\" & sr) 'Moves the backup to the game directory
+        fzBackup.CreateZip(strBackup, strDirectory & "\game\levels\", True, "") 'Creates the backup
+        fi.MoveTo(strDirectory & "\" & strBackup) 'Moves the backup to the game directory
 
     End Sub
 
