@@ -103,13 +103,13 @@ Public Class Installing
 
     Public Sub DeleteAutoexec()
         ProgressBar1.Value = 20
-        Dim r As New FileInfo(InstallWhat.strDirectory & "\autoexec.cfg")
-        r.Delete()
+        Dim fiAutoexec As New FileInfo(InstallWhat.strDirectory & "\autoexec.cfg")
+        fiAutoexec.Delete()
     End Sub
     Public Sub DeleteSystem()
         ProgressBar1.Value = 20
-        Dim s As New FileInfo(InstallWhat.strDirectory & "\system.cfg")
-        s.Delete()
+        Dim fiSystem As New FileInfo(InstallWhat.strDirectory & "\system.cfg")
+        fiSystem.Delete()
     End Sub
 
     Public Sub InjectToD()
@@ -125,26 +125,26 @@ Public Class Installing
                 ' MyLocation.strMyLocation.
                 fzToD.ExtractZip("files\files.install", MyLocation.strMyLocation, FastZip.Overwrite.Never, Nothing, "mission_mission0.xml", InstallWhat.strToDs(x), False)
                 fi = New FileInfo(MyLocation.strMyLocation & "\" & InstallWhat.strToDs(x) & "\mission_mission0.xml")
-                ' zip1.Add gets a bare file name, so the entry sits at the pak root. MoveTo throws
+                ' zipLevel.Add gets a bare file name, so the entry sits at the pak root. MoveTo throws
                 ' if a mission_mission0.xml is already there, which the catch message covers.
                 fi.MoveTo(MyLocation.strMyLocation & "mission_mission0.xml")
 
                 ' CommitUpdate rewrites level.pak in place. A missing pak throws here and ends the
                 ' loop.
-                Using zip1 As New ICSharpCode.SharpZipLib.Zip.ZipFile(InstallWhat.strDirectory & "\game\levels\" & InstallWhat.strToDs(x) & "\level.pak")
-                    zip1.BeginUpdate()
-                    zip1.Add("mission_mission0.xml")
-                    zip1.CommitUpdate()
-                    zip1.Close()
+                Using zipLevel As New ICSharpCode.SharpZipLib.Zip.ZipFile(InstallWhat.strDirectory & "\game\levels\" & InstallWhat.strToDs(x) & "\level.pak")
+                    zipLevel.BeginUpdate()
+                    zipLevel.Add("mission_mission0.xml")
+                    zipLevel.CommitUpdate()
+                    zipLevel.Close()
                 End Using
 
-                Dim wr As New FileInfo(MyLocation.strMyLocation & "mission_mission0.xml")
+                Dim fiMission As New FileInfo(MyLocation.strMyLocation & "mission_mission0.xml")
                 ' Removing the file and the now-empty level folder lets the next level extract and
                 ' move again.
-                wr.Delete()
-                Dim dwr As DirectoryInfo
-                dwr = New DirectoryInfo(MyLocation.strMyLocation & InstallWhat.strToDs(x))
-                dwr.Delete()
+                fiMission.Delete()
+                Dim diLevel As DirectoryInfo
+                diLevel = New DirectoryInfo(MyLocation.strMyLocation & InstallWhat.strToDs(x))
+                diLevel.Delete()
 
                 ProgressBar1.Value += 5
                 x = x + 1
