@@ -20,7 +20,7 @@ Module InstallWhat
     ''' </summary>
     Public Selection(5) As String
     ''' <summary>
-    ''' InjectToD loops until x = 9, so this list must hold exactly nine level folder names.
+    ''' InjectToD injects each of these levels in turn, 5 progress each, so the nine make the 45 Install counts on.
     ''' </summary>
     Public strToDs() As String = New String() {"ascension", "harbor", "ice", "Island", "mine", "rescue", "sphere", "tank", "village"}
 

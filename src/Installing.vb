@@ -148,7 +148,7 @@ Public Class Installing
 
                 ProgressBar1.Value += 5
                 x = x + 1
-            Loop Until x = 9
+            Loop Until x = InstallWhat.strToDs.Length
         Catch ex As Exception
             ' Any failure stops the loop, and the levels already done keep the injected file.
             MessageBox.Show("The uninstaller has encountered an error, this can mean two things:" & ControlChars.NewLine & ControlChars.NewLine & "It seems that mission_mission0.xml was already placed in the same directory as the installer. Place delete it and run the installer again." & ControlChars.NewLine & ControlChars.NewLine & "Or:" & ControlChars.NewLine & ControlChars.NewLine & "Level.pak was not found, did you select the Crysis directory?", "Error: IOException", MessageBoxButtons.OK, MessageBoxIcon.Error)
