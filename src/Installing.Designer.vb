@@ -25,7 +25,7 @@ Partial Class Installing
         Me.ProgressBar1 = New System.Windows.Forms.ProgressBar()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.pnlButtons = New System.Windows.Forms.Panel()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.btnPrevious = New System.Windows.Forms.Button()
         Me.btnNext = New System.Windows.Forms.Button()
         Me.btnCancel = New System.Windows.Forms.Button()
         Me.picbox1 = New System.Windows.Forms.PictureBox()
@@ -64,7 +64,7 @@ Partial Class Installing
         '
         Me.pnlButtons.BackColor = System.Drawing.SystemColors.ActiveCaption
         Me.pnlButtons.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.pnlButtons.Controls.Add(Me.Button1)
+        Me.pnlButtons.Controls.Add(Me.btnPrevious)
         Me.pnlButtons.Controls.Add(Me.btnNext)
         Me.pnlButtons.Controls.Add(Me.btnCancel)
         Me.pnlButtons.Location = New System.Drawing.Point(-8, 337)
@@ -72,15 +72,15 @@ Partial Class Installing
         Me.pnlButtons.Size = New System.Drawing.Size(569, 62)
         Me.pnlButtons.TabIndex = 15
         '
-        'Button1
+        'btnPrevious
         '
-        Me.Button1.Enabled = False
-        Me.Button1.Location = New System.Drawing.Point(292, 9)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 2
-        Me.Button1.Text = "Previous"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnPrevious.Enabled = False
+        Me.btnPrevious.Location = New System.Drawing.Point(292, 9)
+        Me.btnPrevious.Name = "btnPrevious"
+        Me.btnPrevious.Size = New System.Drawing.Size(75, 23)
+        Me.btnPrevious.TabIndex = 2
+        Me.btnPrevious.Text = "Previous"
+        Me.btnPrevious.UseVisualStyleBackColor = True
         '
         'btnNext
         '
@@ -156,7 +156,7 @@ Partial Class Installing
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents picbox1 As System.Windows.Forms.PictureBox
     Friend WithEvents pnlButtons As System.Windows.Forms.Panel
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btnPrevious As System.Windows.Forms.Button
     Friend WithEvents btnNext As System.Windows.Forms.Button
     Friend WithEvents btnCancel As System.Windows.Forms.Button
     Friend WithEvents TimerInstall As System.Windows.Forms.Timer
